@@ -14,6 +14,7 @@ Public Class StringTableTests
 
     <Theory>
     <InlineData("english")>
+    <InlineData("chinese")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -29,6 +30,7 @@ Public Class StringTableTests
 
     <Theory>
     <InlineData("english")>
+    <InlineData("chinese")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
