@@ -15,6 +15,7 @@ Public Class StringTableTests
     <Theory>
     <InlineData("english")>
     <InlineData("chinese")>
+    <InlineData("french")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -31,6 +32,7 @@ Public Class StringTableTests
     <Theory>
     <InlineData("english")>
     <InlineData("chinese")>
+    <InlineData("french")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
