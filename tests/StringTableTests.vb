@@ -16,6 +16,7 @@ Public Class StringTableTests
     <InlineData("english")>
     <InlineData("chinese")>
     <InlineData("french")>
+    <InlineData("german")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -33,6 +34,7 @@ Public Class StringTableTests
     <InlineData("english")>
     <InlineData("chinese")>
     <InlineData("french")>
+    <InlineData("german")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
