@@ -17,6 +17,7 @@ Public Class StringTableTests
     <InlineData("chinese")>
     <InlineData("french")>
     <InlineData("german")>
+    <InlineData("italian")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -35,6 +36,7 @@ Public Class StringTableTests
     <InlineData("chinese")>
     <InlineData("french")>
     <InlineData("german")>
+    <InlineData("italian")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
