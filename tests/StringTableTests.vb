@@ -18,6 +18,7 @@ Public Class StringTableTests
     <InlineData("french")>
     <InlineData("german")>
     <InlineData("italian")>
+    <InlineData("portuguese")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -37,6 +38,7 @@ Public Class StringTableTests
     <InlineData("french")>
     <InlineData("german")>
     <InlineData("italian")>
+    <InlineData("portuguese")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
