@@ -19,6 +19,7 @@ Public Class StringTableTests
     <InlineData("german")>
     <InlineData("italian")>
     <InlineData("portuguese")>
+    <InlineData("russian")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -39,6 +40,7 @@ Public Class StringTableTests
     <InlineData("german")>
     <InlineData("italian")>
     <InlineData("portuguese")>
+    <InlineData("russian")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
