@@ -20,6 +20,7 @@ Public Class StringTableTests
     <InlineData("italian")>
     <InlineData("portuguese")>
     <InlineData("russian")>
+    <InlineData("spanish")>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -41,6 +42,7 @@ Public Class StringTableTests
     <InlineData("italian")>
     <InlineData("portuguese")>
     <InlineData("russian")>
+    <InlineData("spanish")>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
