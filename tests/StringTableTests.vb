@@ -1,5 +1,8 @@
 Public Class StringTableTests
 
+    Public Shared ReadOnly Languages As New TheoryData(Of String) From {
+        "english", "chinese", "french", "german", "italian", "portuguese", "russian", "spanish"}
+
     ' Each String property of My.Resources.<language>, by key, with the text it returns.
     Private Shared Function ReadTable(language As String) As Dictionary(Of String, String)
         Dim table = GetType(My.Resources.english).Assembly.GetType("My.Resources." & language, True)
@@ -13,14 +16,7 @@ Public Class StringTableTests
     End Function
 
     <Theory>
-    <InlineData("english")>
-    <InlineData("chinese")>
-    <InlineData("french")>
-    <InlineData("german")>
-    <InlineData("italian")>
-    <InlineData("portuguese")>
-    <InlineData("russian")>
-    <InlineData("spanish")>
+    <MemberData(NameOf(Languages))>
     Public Sub EveryKeyHasText(language As String)
         Dim english = ReadTable("english")
         Dim table = ReadTable(language)
@@ -35,14 +31,7 @@ Public Class StringTableTests
     End Sub
 
     <Theory>
-    <InlineData("english")>
-    <InlineData("chinese")>
-    <InlineData("french")>
-    <InlineData("german")>
-    <InlineData("italian")>
-    <InlineData("portuguese")>
-    <InlineData("russian")>
-    <InlineData("spanish")>
+    <MemberData(NameOf(Languages))>
     Public Sub PlaceholdersMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
