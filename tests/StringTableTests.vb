@@ -30,13 +30,20 @@ Public Class StringTableTests
         End If
     End Sub
 
+    ' The closing mark of a text (..., ?, ! or .), full-width marks read as their ASCII ones.
+    Private Shared Function Ending(text As String) As String
+        Return Regex.Match(text.Replace("？", "?").Replace("！", "!").Replace("。", "."), "(\.\.\.|[.?!])?$").Value
+    End Function
+
     <Theory>
     <MemberData(NameOf(Languages))>
-    Public Sub PlaceholdersMatchEnglish(language As String)
+    Public Sub PlaceholdersAndEndingMatchEnglish(language As String)
         Dim english = ReadTable("english")
         For Each entry In ReadTable(language)
             Assert.True(Placeholders(english(entry.Key)) = Placeholders(entry.Value),
                         language & "." & entry.Key & ": """ & entry.Value & """ does not carry the placeholders of """ & english(entry.Key) & """")
+            Assert.True(Ending(english(entry.Key)) = Ending(entry.Value),
+                        language & "." & entry.Key & ": """ & entry.Value & """ does not end as """ & english(entry.Key) & """ does")
         Next
     End Sub
 
